@@ -1,7 +1,7 @@
 Namespace My
     Partial Friend Class MyApplication
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.Form1
+            Me.MainForm = Form1
         End Sub
     End Class
 
